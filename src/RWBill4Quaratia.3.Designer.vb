@@ -1,0 +1,4 @@
+Partial Class RWBill4Quaratia
+    Inherits DevExpress.XtraReports.UI.XtraReport
+
+End Class
