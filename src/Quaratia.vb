@@ -152,26 +152,26 @@ Public Class Quaratia
             Dim ProductNodes As XmlNodeList = DocBillItems.DocumentElement.SelectNodes("//BillInfo/Product")
 
             'filling the company name with address..
-            If StoreInfoNode.Attributes.Item("StoreBrandName").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("StoreBrandName").Value + vbCrLf) Else strbilladdress.Append(StoreInfoNode.Attributes.Item("StoreName").Value + vbCrLf)
-            If StoreInfoNode.Attributes.Item("Address1").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("Address1").Value)
-            If StoreInfoNode.Attributes.Item("Address2").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("Address2").Value)
-            If StoreInfoNode.Attributes.Item("Address3").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("Address3").Value)
+            If StoreInfoNode.Attributes("StoreBrandName").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("StoreBrandName").Value + vbCrLf) Else strbilladdress.Append(StoreInfoNode.Attributes("StoreName").Value + vbCrLf)
+            If StoreInfoNode.Attributes("Address1").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("Address1").Value)
+            If StoreInfoNode.Attributes("Address2").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("Address2").Value)
+            If StoreInfoNode.Attributes("Address3").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("Address3").Value)
             strbilladdress.Append(vbCrLf)
-            If StoreInfoNode.Attributes.Item("CityName").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("CityName").Value)
+            If StoreInfoNode.Attributes("CityName").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("CityName").Value)
             ' The " - " between city and pincode, and the line break after them, are added only
             ' when both values are present.
-            If (StoreInfoNode.Attributes.Item("CityName").Value <> "") And (StoreInfoNode.Attributes.Item("Pincode").Value <> "") Then strbilladdress.Append(" - ")
-            If StoreInfoNode.Attributes.Item("Pincode").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("Pincode").Value)
-            If (StoreInfoNode.Attributes.Item("CityName").Value <> "") And (StoreInfoNode.Attributes.Item("Pincode").Value <> "") Then strbilladdress.Append(vbCrLf)
-            If StoreInfoNode.Attributes.Item("LandLine").Value <> "" Then strbilladdress.Append("Phone : " + StoreInfoNode.Attributes.Item("LandLine").Value)
+            If (StoreInfoNode.Attributes("CityName").Value <> "") And (StoreInfoNode.Attributes("Pincode").Value <> "") Then strbilladdress.Append(" - ")
+            If StoreInfoNode.Attributes("Pincode").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("Pincode").Value)
+            If (StoreInfoNode.Attributes("CityName").Value <> "") And (StoreInfoNode.Attributes("Pincode").Value <> "") Then strbilladdress.Append(vbCrLf)
+            If StoreInfoNode.Attributes("LandLine").Value <> "" Then strbilladdress.Append("Phone : " + StoreInfoNode.Attributes("LandLine").Value)
             ' The ". " between phone and fax, and the line break after them, are added only when
             ' both values are present.
-            If (StoreInfoNode.Attributes.Item("LandLine").Value <> "") And (StoreInfoNode.Attributes.Item("Fax").Value <> "") Then strbilladdress.Append(". ")
-            If StoreInfoNode.Attributes.Item("Fax").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes.Item("Fax").Value)
-            If (StoreInfoNode.Attributes.Item("LandLine").Value <> "") And (StoreInfoNode.Attributes.Item("Fax").Value <> "") Then strbilladdress.Append(vbCrLf)
-            If StoreInfoNode.Attributes.Item("DLNumber").Value <> "" Then strbilladdress.Append("Dl No : " + StoreInfoNode.Attributes.Item("DLNumber").Value) : strbilladdress.Append(vbCrLf)
-            If StoreInfoNode.Attributes.Item("TINNumber").Value <> "" Then strbilladdress.Append("TIN No : " + StoreInfoNode.Attributes.Item("TINNumber").Value) : strbilladdress.Append(vbCrLf)
-            If StoreInfoNode.Attributes.Item("CSTNumber").Value <> "" Then strbilladdress.Append("CST No : " + StoreInfoNode.Attributes.Item("CSTNumber").Value) : strbilladdress.Append(vbCrLf)
+            If (StoreInfoNode.Attributes("LandLine").Value <> "") And (StoreInfoNode.Attributes("Fax").Value <> "") Then strbilladdress.Append(". ")
+            If StoreInfoNode.Attributes("Fax").Value <> "" Then strbilladdress.Append(StoreInfoNode.Attributes("Fax").Value)
+            If (StoreInfoNode.Attributes("LandLine").Value <> "") And (StoreInfoNode.Attributes("Fax").Value <> "") Then strbilladdress.Append(vbCrLf)
+            If StoreInfoNode.Attributes("DLNumber").Value <> "" Then strbilladdress.Append("Dl No : " + StoreInfoNode.Attributes("DLNumber").Value) : strbilladdress.Append(vbCrLf)
+            If StoreInfoNode.Attributes("TINNumber").Value <> "" Then strbilladdress.Append("TIN No : " + StoreInfoNode.Attributes("TINNumber").Value) : strbilladdress.Append(vbCrLf)
+            If StoreInfoNode.Attributes("CSTNumber").Value <> "" Then strbilladdress.Append("CST No : " + StoreInfoNode.Attributes("CSTNumber").Value) : strbilladdress.Append(vbCrLf)
             RptBill.CellHeader.Text = strbilladdress.ToString
             ' The builder is emptied here so it can be reused for the customer address.
             strbilladdress.Remove(0, strbilladdress.Length)
@@ -197,20 +197,20 @@ Public Class Quaratia
                 Dim CustDetails As XmlNode
                 CustDetails = DocCustDetails.DocumentElement.SelectSingleNode("//StoreDetails/Store")
 
-                If CustDetails.Attributes.Item("DLNumber").Value <> "" Then RptBill.cellDlNo.Text = CustDetails.Attributes.Item("DLNumber").Value
-                If CustDetails.Attributes.Item("TINNumber").Value <> "" Then RptBill.cellTinNo.Text = CustDetails.Attributes.Item("TINNumber").Value
-                If CustDetails.Attributes.Item("CSTNumber").Value <> "" Then RptBill.cellCstNo.Text = CustDetails.Attributes.Item("CSTNumber").Value
-                If CustDetails.Attributes.Item("StoreName").Value <> "" Then RptBill.cellCus1.Text = CustDetails.Attributes.Item("StoreName").Value
-                If CustDetails.Attributes.Item("Address1").Value <> "" Then strbilladdress.Append(CustDetails.Attributes.Item("Address1").Value)
-                If CustDetails.Attributes.Item("Address2").Value <> "" Then strbilladdress.Append(CustDetails.Attributes.Item("Address2").Value)
-                If CustDetails.Attributes.Item("Address3").Value <> "" Then strbilladdress.Append(CustDetails.Attributes.Item("Address3").Value)
+                If CustDetails.Attributes("DLNumber").Value <> "" Then RptBill.cellDlNo.Text = CustDetails.Attributes("DLNumber").Value
+                If CustDetails.Attributes("TINNumber").Value <> "" Then RptBill.cellTinNo.Text = CustDetails.Attributes("TINNumber").Value
+                If CustDetails.Attributes("CSTNumber").Value <> "" Then RptBill.cellCstNo.Text = CustDetails.Attributes("CSTNumber").Value
+                If CustDetails.Attributes("StoreName").Value <> "" Then RptBill.cellCus1.Text = CustDetails.Attributes("StoreName").Value
+                If CustDetails.Attributes("Address1").Value <> "" Then strbilladdress.Append(CustDetails.Attributes("Address1").Value)
+                If CustDetails.Attributes("Address2").Value <> "" Then strbilladdress.Append(CustDetails.Attributes("Address2").Value)
+                If CustDetails.Attributes("Address3").Value <> "" Then strbilladdress.Append(CustDetails.Attributes("Address3").Value)
                 RptBill.cellCus2.Text = strbilladdress.ToString
                 ' Emptied again so that the city and pincode go into their own cell.
                 strbilladdress.Remove(0, strbilladdress.Length)
 
-                If CustDetails.Attributes.Item("CityName").Value <> "" Then strbilladdress.Append(CustDetails.Attributes.Item("CityName").Value)
-                If CustDetails.Attributes.Item("CityName").Value <> "" And CustDetails.Attributes.Item("Pincode").Value <> "" Then strbilladdress.Append("-")
-                If CustDetails.Attributes.Item("Pincode").Value <> "" Then strbilladdress.Append(CustDetails.Attributes.Item("Pincode").Value)
+                If CustDetails.Attributes("CityName").Value <> "" Then strbilladdress.Append(CustDetails.Attributes("CityName").Value)
+                If CustDetails.Attributes("CityName").Value <> "" And CustDetails.Attributes("Pincode").Value <> "" Then strbilladdress.Append("-")
+                If CustDetails.Attributes("Pincode").Value <> "" Then strbilladdress.Append(CustDetails.Attributes("Pincode").Value)
                 RptBill.cellCus3.Text = strbilladdress.ToString
             End If
 
