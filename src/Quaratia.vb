@@ -217,7 +217,7 @@ Public Class Quaratia
             RptBill.cellInvoiceno.Text = BillNo
             RptBill.cellDate.Text = BillDate.ToString("dd/MM/yy")
             RptBill.DataSource = objDS
-            RptBill.DataMember = "Products"
+            RptBill.DataMember = "Product"
             ' Each line amount is rounded to two decimals before it is added. This runs before the
             ' padding below, so blank rows never reach CDbl.
             For Each Objrow As DataRow In objDS.Tables("Product").Rows
@@ -233,19 +233,17 @@ Public Class Quaratia
                     objDS.Tables(0).Rows.Add(RowBlank)
                 Next
             End If
-            ' The bindings use the "Products" DataSet name, which matches the DataMember set
-            ' above.
-            RptBill.cellNo.DataBindings.Add("Text", objDS, "Products.SNo")
-            RptBill.cellProducts.DataBindings.Add("Text", objDS, "Products.ProductName")
-            RptBill.cellUnit.DataBindings.Add("Text", objDS, "Products.SaleUnit")
-            RptBill.cellBatchNo.DataBindings.Add("Text", objDS, "Products.BatchDescription")
-            RptBill.cellExp.DataBindings.Add("Text", objDS, "Products.ExpDate1")
-            RptBill.cellQty.DataBindings.Add("Text", objDS, "Products.Quantity")
-            RptBill.cellFree.DataBindings.Add("Text", objDS, "Products.FreeQty")
-            RptBill.cellVat.DataBindings.Add("Text", objDS, "Products.Tax")
-            RptBill.cellMrp.DataBindings.Add("Text", objDS, "Products.MRP")
-            RptBill.cellRate.DataBindings.Add("Text", objDS, "Products.Price")
-            RptBill.cellAmount.DataBindings.Add("Text", objDS, "Products.BillAmount")
+            RptBill.cellNo.DataBindings.Add("Text", objDS, "Product.SNo")
+            RptBill.cellProducts.DataBindings.Add("Text", objDS, "Product.ProductName")
+            RptBill.cellUnit.DataBindings.Add("Text", objDS, "Product.SaleUnit")
+            RptBill.cellBatchNo.DataBindings.Add("Text", objDS, "Product.BatchDescription")
+            RptBill.cellExp.DataBindings.Add("Text", objDS, "Product.ExpDate1")
+            RptBill.cellQty.DataBindings.Add("Text", objDS, "Product.Quantity")
+            RptBill.cellFree.DataBindings.Add("Text", objDS, "Product.FreeQty")
+            RptBill.cellVat.DataBindings.Add("Text", objDS, "Product.Tax")
+            RptBill.cellMrp.DataBindings.Add("Text", objDS, "Product.MRP")
+            RptBill.cellRate.DataBindings.Add("Text", objDS, "Product.Price")
+            RptBill.cellAmount.DataBindings.Add("Text", objDS, "Product.BillAmount")
 
             ' TransID picks the total rule. A value of 1 uses the header GrossAmount less ROD. A
             ' value of 2 is a sales return, which uses the summed lines. Any other value uses the

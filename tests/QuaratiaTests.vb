@@ -34,6 +34,21 @@ Public Class QuaratiaTests
         Assert.Equal(Total, Print(2).cellTotAmount.Text)
     End Sub
 
+    <Fact>
+    Public Sub DetailBindingsNameTheLinesTable()
+        AddBill(10, 1, "", 10D, 0D, (5D, 10D))
+
+        Dim Report As RWBill4Quaratia = Print(10)
+        Dim Table As DataTable = CType(Report.DataSource, DataSet).Tables(Report.DataMember)
+
+        Assert.Same(Lines(Report), Table)
+        For Each Cell As XRTableCell In Report.XrTableRow9.Cells
+            Dim Member() As String = Cell.DataBindings(0).DataMember.Split("."c)
+            Assert.Equal(Report.DataMember, Member(0))
+            Assert.True(Table.Columns.Contains(Member(1)), Member(1))
+        Next
+    End Sub
+
     <Theory>
     <InlineData("")>
     <InlineData("0")>
