@@ -260,7 +260,7 @@ Public Class Quaratia
                 If Val(HeaderNode.Attributes("ROD").Value) < 0 Then RptBill.cellTotAmount.Text = Format(CDbl(TotAmount) + Val(Robj.ROD), "FIXED") _
                     Else RptBill.cellTotAmount.Text = Format(CDbl(TotAmount) - Val(Robj.ROD), "FIXED")
                 ' This label marks the bill as a sales return note.
-                RptBill.u.Text = "SR Note No."
+                RptBill.cellInvoiceNoCaption.Text = "SR Note No."
             Else
                 RptBill.cellTotAmount.Text = Format(CDbl(TotAmount) - Val(HeaderNode.Attributes("ROD").Value), "FIXED")
             End If

@@ -49,6 +49,16 @@ Public Class QuaratiaTests
         Next
     End Sub
 
+    <Fact>
+    Public Sub ReturnNoteLabelsTheInvoiceNumber()
+        AddBill(11, 2, "", 10D, 0D, (5D, 10D))
+
+        Dim Report As RWBill4Quaratia = Print(11)
+
+        Assert.Equal("SR Note No.", Report.cellInvoiceNoCaption.Text)
+        Assert.Equal("TIN NO     :", Report.u.Text)
+    End Sub
+
     <Theory>
     <InlineData("")>
     <InlineData("0")>
