@@ -191,7 +191,7 @@ Public Class Quaratia
                     DocCustDetails = New XmlDocument
                     DocCustDetails.LoadXml(XCustDetails)
                 Else
-                    Throw New ApplicationException(b4printdoc + " - " + "ssp_GetStoreDetails4PrintOut")
+                    Throw New ApplicationException(XCustDetails + " - " + "ssp_GetStoreDetails4PrintOut")
                 End If
 
                 Dim CustDetails As XmlNode

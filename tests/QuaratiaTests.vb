@@ -136,4 +136,13 @@ Public Class QuaratiaTests
         Assert.Contains("Store 9003 not found", ex.Message)
         Assert.EndsWith(" - ssp_GetStoreDetails4PrintOut", ex.Message)
     End Sub
+
+    <Fact>
+    Public Sub UnknownCustomerRaisesTheReplyText()
+        AddBill(12, 1, "9003", 10D, 0D, (5D, 10D))
+
+        Dim ex = Assert.Throws(Of ApplicationException)(Sub() Print(12))
+
+        Assert.Contains("Store 9003 not found", ex.Message)
+    End Sub
 End Class
