@@ -253,7 +253,7 @@ Public Class Quaratia
                 ' Val reads an empty or non-numeric attribute as 0.
                 RptBill.cellTotAmount.Text = Format(Val(HeaderNode.Attributes("GrossAmount").Value) - Val(HeaderNode.Attributes("ROD").Value), "FIXED")
             ElseIf New SaleInfo("BillDate='" + Format(Print_TransactionDate, "yyyy-MM-dd") + "' AND BillSeries = '" + Replace(Print_TransactionSeries, "'", "''") & "' AND BillNumber=" & Print_TransactionNumber & " AND StoreCode=" & Print_StoreCode, Con).TransID = 2 Then
-                Dim Robj As New SaleInfo("StoreCode=" & Print_StoreCode & " AND BillDate='" & Print_TransactionDate & "' AND BillSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' AND BillNumber=" & Print_TransactionNumber, Con)
+                Dim Robj As New SaleInfo("StoreCode=" & Print_StoreCode & " AND BillDate='" & Format(Print_TransactionDate, "yyyy-MM-dd") & "' AND BillSeries='" & Replace(Print_TransactionSeries, "'", "''") & "' AND BillNumber=" & Print_TransactionNumber, Con)
                 ' For a return, the sign of the header ROD decides whether the SaleInfo ROD is
                 ' added or subtracted. For example, lines totalling 500.30 with ROD 0.30 and a
                 ' header ROD that is not negative print 500.00.

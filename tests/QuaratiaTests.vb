@@ -34,6 +34,19 @@ Public Class QuaratiaTests
         Assert.Equal(Total, Print(2).cellTotAmount.Text)
     End Sub
 
+    ' The return's ROD is read with the bill date in the database's form, whatever the culture.
+    <Fact>
+    Public Sub ReturnTotalDoesNotDependOnTheCulture()
+        AddBill(3, 2, "", 310.3D, -0.7D, (5D, 100.1D), (5D, 200.2D))
+        Dim Culture As Globalization.CultureInfo = Threading.Thread.CurrentThread.CurrentCulture
+        Threading.Thread.CurrentThread.CurrentCulture = New Globalization.CultureInfo("en-GB")
+        Try
+            Assert.Equal("299.60", Print(3).cellTotAmount.Text)
+        Finally
+            Threading.Thread.CurrentThread.CurrentCulture = Culture
+        End Try
+    End Sub
+
     <Fact>
     Public Sub DetailBindingsNameTheLinesTable()
         AddBill(10, 1, "", 10D, 0D, (5D, 10D))
