@@ -278,7 +278,7 @@ Public Class Quaratia
         Catch ex As Exception
             Throw ex
         Finally
-            If Con.State <> ConnectionState.Closed AndAlso Con IsNot Nothing Then Con.Close()
+            If Con IsNot Nothing AndAlso Con.State <> ConnectionState.Closed Then Con.Close()
         End Try
     End Function
 
