@@ -1,4 +1,0 @@
-Partial Class RWBill4Quaratia
-    Inherits DevExpress.XtraReports.UI.XtraReport
-
-End Class
