@@ -41,7 +41,7 @@ Partial Public Class RWBill4Quaratia
         Me.cellAddress = New DevExpress.XtraReports.UI.XRTableCell()
         Me.XrTable2 = New DevExpress.XtraReports.UI.XRTable()
         Me.XrTableRow3 = New DevExpress.XtraReports.UI.XRTableRow()
-        Me.u = New DevExpress.XtraReports.UI.XRTableCell()
+        Me.cellTinNoCaption = New DevExpress.XtraReports.UI.XRTableCell()
         Me.cellTinNo = New DevExpress.XtraReports.UI.XRTableCell()
         Me.cellInvoiceNoCaption = New DevExpress.XtraReports.UI.XRTableCell()
         Me.XrTableCell5 = New DevExpress.XtraReports.UI.XRTableCell()
@@ -539,23 +539,23 @@ Partial Public Class RWBill4Quaratia
         '
         'XrTableRow3
         '
-        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.u, Me.cellTinNo, Me.cellInvoiceNoCaption, Me.XrTableCell5, Me.cellInvoiceno})
+        Me.XrTableRow3.Cells.AddRange(New DevExpress.XtraReports.UI.XRTableCell() {Me.cellTinNoCaption, Me.cellTinNo, Me.cellInvoiceNoCaption, Me.XrTableCell5, Me.cellInvoiceno})
         Me.XrTableRow3.Name = "XrTableRow3"
         Me.XrTableRow3.Size = New System.Drawing.Size(545, 23)
         '
-        'u
+        'cellTinNoCaption
         '
-        Me.u.Borders = DevExpress.XtraPrinting.BorderSide.None
-        Me.u.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
-        Me.u.Location = New System.Drawing.Point(0, 0)
-        Me.u.Name = "u"
-        Me.u.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
-        Me.u.Size = New System.Drawing.Size(84, 23)
-        Me.u.StylePriority.UseBorders = False
-        Me.u.StylePriority.UseFont = False
-        Me.u.StylePriority.UseTextAlignment = False
-        Me.u.Text = "TIN NO     :"
-        Me.u.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
+        Me.cellTinNoCaption.Borders = DevExpress.XtraPrinting.BorderSide.None
+        Me.cellTinNoCaption.Font = New System.Drawing.Font("Tahoma", 8.25!, System.Drawing.FontStyle.Bold, System.Drawing.GraphicsUnit.Point, CType(0, Byte))
+        Me.cellTinNoCaption.Location = New System.Drawing.Point(0, 0)
+        Me.cellTinNoCaption.Name = "cellTinNoCaption"
+        Me.cellTinNoCaption.Padding = New DevExpress.XtraPrinting.PaddingInfo(2, 2, 0, 0, 100.0!)
+        Me.cellTinNoCaption.Size = New System.Drawing.Size(84, 23)
+        Me.cellTinNoCaption.StylePriority.UseBorders = False
+        Me.cellTinNoCaption.StylePriority.UseFont = False
+        Me.cellTinNoCaption.StylePriority.UseTextAlignment = False
+        Me.cellTinNoCaption.Text = "TIN NO     :"
+        Me.cellTinNoCaption.TextAlignment = DevExpress.XtraPrinting.TextAlignment.MiddleLeft
         '
         'cellTinNo
         '

@@ -30,7 +30,7 @@ Partial Class RWBill4Quaratia
     Friend WithEvents cellClientAddress As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTable2 As DevExpress.XtraReports.UI.XRTable
     Friend WithEvents XrTableRow3 As DevExpress.XtraReports.UI.XRTableRow
-    Friend WithEvents u As DevExpress.XtraReports.UI.XRTableCell
+    Friend WithEvents cellTinNoCaption As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cellInvoiceNoCaption As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents XrTableCell5 As DevExpress.XtraReports.UI.XRTableCell
     Friend WithEvents cellInvoiceno As DevExpress.XtraReports.UI.XRTableCell

@@ -69,7 +69,7 @@ Public Class QuaratiaTests
         Dim Report As RWBill4Quaratia = Print(11)
 
         Assert.Equal("SR Note No.", Report.cellInvoiceNoCaption.Text)
-        Assert.Equal("TIN NO     :", Report.u.Text)
+        Assert.Equal("TIN NO     :", Report.cellTinNoCaption.Text)
     End Sub
 
     <Theory>
