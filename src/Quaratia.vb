@@ -257,12 +257,12 @@ Public Class Quaratia
                 ' For a return, the sign of the header ROD decides whether the SaleInfo ROD is
                 ' added or subtracted. For example, lines totalling 500.30 with ROD 0.30 and a
                 ' header ROD that is not negative print 500.00.
-                If Val(HeaderNode.Attributes("ROD").Value) < 0 Then RptBill.cellTotAmount.Text = Format(CDbl(TotAmount) + Val(Robj.ROD), "FIXED") _
-                    Else RptBill.cellTotAmount.Text = Format(CDbl(TotAmount) - Val(Robj.ROD), "FIXED")
+                If Val(HeaderNode.Attributes("ROD").Value) < 0 Then RptBill.cellTotAmount.Text = Format(TotAmount + Val(Robj.ROD), "FIXED") _
+                    Else RptBill.cellTotAmount.Text = Format(TotAmount - Val(Robj.ROD), "FIXED")
                 ' This label marks the bill as a sales return note.
                 RptBill.cellInvoiceNoCaption.Text = "SR Note No."
             Else
-                RptBill.cellTotAmount.Text = Format(CDbl(TotAmount) - Val(HeaderNode.Attributes("ROD").Value), "FIXED")
+                RptBill.cellTotAmount.Text = Format(TotAmount - Val(HeaderNode.Attributes("ROD").Value), "FIXED")
             End If
 
             RptBill.cellTotVat.Text = HeaderNode.Attributes("TotalVAT").Value
