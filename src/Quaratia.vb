@@ -289,9 +289,7 @@ Public Class Quaratia
     ''' </summary>
     Public Function GetRow() As XRTableRow
         Dim row As New XRTableRow
-        Dim fnt As String = "Tahoma"
-        Dim size As Integer = 8
-        Dim font As New System.Drawing.Font(fnt, size, System.Drawing.FontStyle.Regular)
+        Dim font As New System.Drawing.Font("Tahoma", 8, System.Drawing.FontStyle.Regular)
         Try
             row.Font = font
             row.Height = RptBill.rowSample.Height
